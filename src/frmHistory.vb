@@ -1,0 +1,205 @@
+Imports System.Xml
+
+
+Public Class frmHistory
+
+    Private mouse_offset As Point
+
+    ''' <summary>
+    ''' Must be set before the form loads; the delete step reloads and overwrites this same file.
+    ''' </summary>
+    Public Fajl As String ' Variable for file path
+
+    Public Sub New()
+
+        ' This call is required by the designer.
+        InitializeComponent()
+
+        AddHandler agpHeader.MouseDown, AddressOf agpHeader_MouseDown
+
+    End Sub
+
+    Private Sub frmHistory_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        DataGridView1.AutoGenerateColumns = True
+        DataGridView1.Rows.Clear()
+
+        Dim XMLFile As New XmlDocument()
+
+        XMLFile.Load(Fajl) ' Load message history file
+
+        Dim XMLLogTime As XmlNodeList
+        XMLLogTime = XMLFile.GetElementsByTagName("Log")
+        ' Message tag list
+        Dim XMLMessageTime As XmlNodeList
+        ' The Message, From, To and Text lists are read in parallel by index, so the nth From, To
+        ' and Text are taken to belong to the nth Message.
+        XMLMessageTime = XMLFile.GetElementsByTagName("Message")
+        ' From, To tag list
+        Dim XMLPorukaFrom As XmlNodeList
+        XMLPorukaFrom = XMLFile.GetElementsByTagName("From")
+        Dim XMLPorukaTo As XmlNodeList
+        XMLPorukaTo = XMLFile.GetElementsByTagName("To")
+        ' Text tag list
+        Dim XMLPorukaTXT As XmlNodeList
+        XMLPorukaTXT = XMLFile.GetElementsByTagName("Text")
+
+        Dim br As Integer = 0
+        ' Find all messages and add them to table
+        Dim porukaddd() As Object
+        porukaddd = Nothing
+        While br < XMLMessageTime.Count
+
+            Try
+                porukaddd = New Object() {XMLMessageTime.Item(br).Attributes("Date").InnerText, _
+                                          XMLMessageTime.Item(br).Attributes("Time").InnerText, _
+                                          XMLPorukaFrom.Item(br).ChildNodes(0).Attributes("FriendlyName").InnerText, _
+                                          XMLPorukaTo.Item(br).ChildNodes(0).Attributes("FriendlyName").InnerText, _
+                                          XMLPorukaTXT.Item(br).InnerText}
+
+            Catch ex As Exception
+
+            End Try
+
+            ' A row is added for every Message element, even when reading its fields fails, so
+            ' grid row br stays aligned with element br for the shading below.
+            DataGridView1.Rows.Add(porukaddd)
+
+            Dim session As Integer
+            Try
+                ' Quotes are stripped before conversion. A SessionID of "3" gives 3, which is odd
+                ' and shades the row, while 4 stays white. A missing or non-numeric ID leaves the
+                ' row unshaded.
+                session = CInt(Replace(XMLMessageTime.Item(br).Attributes("SessionID").InnerText, """", ""))
+                If ((session And 1) = 1) Then
+                    DataGridView1.Rows(br).DefaultCellStyle.BackColor = Color.LightCyan 'Change the background color
+
+                End If
+            Catch ex As Exception
+
+            End Try
+
+            br = br + 1 ' Move to the next message
+        End While
+
+
+    End Sub
+
+
+    Private Sub agpHeader_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles agpHeader.MouseMove
+
+        ' If LEFT mouse button is down, move window by position of click minus screen offset position
+        If e.Button = Windows.Forms.MouseButtons.Left Then
+            Dim loc As Point = System.Windows.Forms.Control.MousePosition
+            loc.Offset(Me.mouse_offset.X, Me.mouse_offset.Y)
+            Me.Location = loc
+        End If
+
+    End Sub
+
+    ' Close the window
+    Private Sub pbClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbClose.Click
+
+        Me.Close()
+
+    End Sub
+
+    ' Minimize the window
+    Private Sub pbMinimize_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbMinimize.Click
+
+        Me.WindowState = FormWindowState.Minimized
+
+    End Sub
+
+    ' Maximize or restore the window
+    Private Sub pbMaximize_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbMaximize.Click
+
+        ' Change window size between max and normal
+        If Me.WindowState = FormWindowState.Maximized Then
+            Me.WindowState = FormWindowState.Normal
+        Else
+            Me.WindowState = FormWindowState.Maximized
+        End If
+
+    End Sub
+
+    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
+        ' Check or uncheck all messages
+        Dim j As Integer
+        ' RowCount includes rows hidden by the filter, so those are checked or unchecked too.
+        For j = 0 To DataGridView1.RowCount - 1
+            Try
+                If CheckBox1.CheckState = CheckState.Checked Then
+                    DataGridView1.Item("CheckColumn", j).Value = True
+                Else
+                    DataGridView1.Item("CheckColumn", j).Value = False
+                End If
+
+            Catch ex As Exception
+
+            End Try
+
+        Next
+    End Sub
+
+    Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
+
+        Dim XMLFile As New XmlDocument()
+
+        XMLFile.Load(Fajl) ' Load message history file
+
+        Dim br As Integer
+
+        ' Walks backwards so RemoveAt does not shift the rows still to be visited.
+        For br = DataGridView1.RowCount - 1 To 0 Step -1
+            Try
+                ' A message is found by its Date and Time alone; the first Message under the root
+                ' Log element with both values is removed.
+                If DataGridView1.Item("CheckColumn", br).Value = True Then
+                    ' Find message in XML file and remove it
+
+                    Dim porukaid As XmlNode = XMLFile.SelectSingleNode(CStr("Log/Message[@Date='" + DataGridView1.Item("DateColumn", br).Value + "' and @Time='" + DataGridView1.Item("TimeColumn", br).Value + "']"))
+
+                    If porukaid IsNot Nothing Then
+                        porukaid.ParentNode.RemoveChild(porukaid)
+
+                        DataGridView1.Item("CheckColumn", br).Value = False
+
+                        DataGridView1.Rows.RemoveAt(br)
+
+                    End If
+                End If
+
+            Catch ex As Exception
+
+            End Try
+        Next
+        ' The file is written back even when no rows were removed.
+        XMLFile.Save(Fajl)
+
+        MsgBox("Selected messages have been deleted!")
+    End Sub
+
+    Private Sub btnFilter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFilter.Click
+
+        Dim p As Integer
+        For p = 0 To DataGridView1.RowCount - 1
+            Try
+                ' An unchecked date picker skips the date test. The text test is a case-sensitive
+                ' substring match, so an empty box matches every row. A row whose test throws
+                ' keeps its previous visibility.
+                If (((Not (dtpDate.Checked)) Or (dtpDate.Checked And CDate(DataGridView1.Item("DateColumn", p).Value) = CDate(dtpDate.Value.Date.ToShortDateString))) And (DataGridView1.Item("MessageColumn", p).Value.ToString.Contains(txtMessage.Text))) Then
+
+                    DataGridView1.Rows(p).Visible = True
+                Else
+
+                    DataGridView1.Rows(p).Visible = False
+                End If
+
+            Catch ex As Exception
+
+            End Try
+        Next
+    End Sub
+
+End Class
