@@ -72,6 +72,9 @@ Public Class frmHistory
                 ' row unshaded.
                 session = CInt(Replace(XMLMessageTime.Item(br).Attributes("SessionID").InnerText, """", ""))
                 If ((session And 1) = 1) Then
+                    ' The row gets its own copy of the style it shares with the row template, so the
+                    ' other rows stay white.
+                    DataGridView1.Rows(br).DefaultCellStyle = DataGridView1.Rows(br).DefaultCellStyle.Clone()
                     DataGridView1.Rows(br).DefaultCellStyle.BackColor = Color.LightCyan 'Change the background color
 
                 End If
@@ -85,6 +88,13 @@ Public Class frmHistory
 
     End Sub
 
+
+    Private Sub agpHeader_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+
+        ' Remember where the header was grabbed, so that point stays under the pointer
+        Me.mouse_offset = New Point(-e.X, -e.Y)
+
+    End Sub
 
     Private Sub agpHeader_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles agpHeader.MouseMove
 
@@ -145,6 +155,9 @@ Public Class frmHistory
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
 
         Dim XMLFile As New XmlDocument()
+        ' The file is saved as the client wrote it (one line), since frmMain reads the FriendlyName
+        ' from the node right after From and To.
+        XMLFile.PreserveWhitespace = True
 
         XMLFile.Load(Fajl) ' Load message history file
 

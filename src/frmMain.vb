@@ -25,17 +25,17 @@ Public Class frmMain
                 If kljucevic.Length > 1 Then
                     Try
                         sKey = msnKey.OpenSubKey(kljucevic)
+                        i = sKey.GetValue("UTL").ToString.IndexOf("@")
+                        ' This keeps the characters from index 17 up to the "@". If "@" is at
+                        ' index 25, that is 8 characters. A missing "@", or one before index 17,
+                        ' throws, and the Catch skips the entry before it takes a slot below.
+                        Me.cmbAccounts.Items.Add(sKey.GetValue("UTL").ToString.Substring(17, i - 17))
                         ukupnoAccounts += 1
                         ' ReDim gives ukupnoAccounts + 1 slots, so Length - 2 is the slot for this
                         ' account. After the first account the length is 2 and the path goes to
                         ' index 0. cmbAccounts.SelectedIndex is later used to index this array.
                         ReDim Preserve accountsPath(ukupnoAccounts)
                         Me.accountsPath(Me.accountsPath.Length - 2) = CStr(sKey.GetValue("MessageLogPath"))
-                        i = sKey.GetValue("UTL").ToString.IndexOf("@")
-                        ' This keeps the characters from index 17 up to the "@". If "@" is at
-                        ' index 25, that is 8 characters. A missing "@", or one before index 17,
-                        ' throws, and the Catch skips the entry.
-                        Me.cmbAccounts.Items.Add(sKey.GetValue("UTL").ToString.Substring(17, i - 17))
                     Catch ex As Exception
                     End Try
                 End If
@@ -51,6 +51,11 @@ Public Class frmMain
             End Try
 
         End If
+    End Sub
+
+    Private Sub agpHeader_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        ' Keeps the point where the header was grabbed under the pointer while it moves.
+        Me.mouse_offset = New Point(-e.X, -e.Y)
     End Sub
 
     Private Sub agpHeader_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles agpHeader.MouseMove
