@@ -406,6 +406,44 @@ Partial Public Class NewDataSet
         MyBase.Tables.Add(Me.tableInvitation)
         Me.tableInvitationResponse = New InvitationResponseDataTable()
         MyBase.Tables.Add(Me.tableInvitationResponse)
+        ' The nested relations go in before the foreign keys: a table nested in several parents only
+        ' takes another nested relation while each of its foreign keys already has its relation.
+        Me.relationLog_Message = New Global.System.Data.DataRelation("Log_Message", New Global.System.Data.DataColumn() {Me.tableLog.Log_IdColumn}, New Global.System.Data.DataColumn() {Me.tableMessage.Log_IdColumn}, false)
+        Me.relationLog_Message.Nested = true
+        Me.Relations.Add(Me.relationLog_Message)
+        Me.relationMessage_From = New Global.System.Data.DataRelation("Message_From", New Global.System.Data.DataColumn() {Me.tableMessage.Message_IdColumn}, New Global.System.Data.DataColumn() {Me.tableFrom.Message_IdColumn}, false)
+        Me.relationMessage_From.Nested = true
+        Me.Relations.Add(Me.relationMessage_From)
+        Me.relationInvitation_From = New Global.System.Data.DataRelation("Invitation_From", New Global.System.Data.DataColumn() {Me.tableInvitation.Invitation_IdColumn}, New Global.System.Data.DataColumn() {Me.tableFrom.Invitation_IdColumn}, false)
+        Me.relationInvitation_From.Nested = true
+        Me.Relations.Add(Me.relationInvitation_From)
+        Me.relationInvitationResponse_From = New Global.System.Data.DataRelation("InvitationResponse_From", New Global.System.Data.DataColumn() {Me.tableInvitationResponse.InvitationResponse_IdColumn}, New Global.System.Data.DataColumn() {Me.tableFrom.InvitationResponse_IdColumn}, false)
+        Me.relationInvitationResponse_From.Nested = true
+        Me.Relations.Add(Me.relationInvitationResponse_From)
+        Me.relationFrom_User = New Global.System.Data.DataRelation("From_User", New Global.System.Data.DataColumn() {Me.tableFrom.From_IdColumn}, New Global.System.Data.DataColumn() {Me.tableUser.From_IdColumn}, false)
+        Me.relationFrom_User.Nested = true
+        Me.Relations.Add(Me.relationFrom_User)
+        Me.relationTo_User = New Global.System.Data.DataRelation("To_User", New Global.System.Data.DataColumn() {Me.table_To.To_IdColumn}, New Global.System.Data.DataColumn() {Me.tableUser.To_IdColumn}, false)
+        Me.relationTo_User.Nested = true
+        Me.Relations.Add(Me.relationTo_User)
+        Me.relationMessage_To = New Global.System.Data.DataRelation("Message_To", New Global.System.Data.DataColumn() {Me.tableMessage.Message_IdColumn}, New Global.System.Data.DataColumn() {Me.table_To.Message_IdColumn}, false)
+        Me.relationMessage_To.Nested = true
+        Me.Relations.Add(Me.relationMessage_To)
+        Me.relationMessage_Text = New Global.System.Data.DataRelation("Message_Text", New Global.System.Data.DataColumn() {Me.tableMessage.Message_IdColumn}, New Global.System.Data.DataColumn() {Me.tableText.Message_IdColumn}, false)
+        Me.relationMessage_Text.Nested = true
+        Me.Relations.Add(Me.relationMessage_Text)
+        Me.relationInvitation_Text = New Global.System.Data.DataRelation("Invitation_Text", New Global.System.Data.DataColumn() {Me.tableInvitation.Invitation_IdColumn}, New Global.System.Data.DataColumn() {Me.tableText.Invitation_IdColumn}, false)
+        Me.relationInvitation_Text.Nested = true
+        Me.Relations.Add(Me.relationInvitation_Text)
+        Me.relationInvitationResponse_Text = New Global.System.Data.DataRelation("InvitationResponse_Text", New Global.System.Data.DataColumn() {Me.tableInvitationResponse.InvitationResponse_IdColumn}, New Global.System.Data.DataColumn() {Me.tableText.InvitationResponse_IdColumn}, false)
+        Me.relationInvitationResponse_Text.Nested = true
+        Me.Relations.Add(Me.relationInvitationResponse_Text)
+        Me.relationLog_Invitation = New Global.System.Data.DataRelation("Log_Invitation", New Global.System.Data.DataColumn() {Me.tableLog.Log_IdColumn}, New Global.System.Data.DataColumn() {Me.tableInvitation.Log_IdColumn}, false)
+        Me.relationLog_Invitation.Nested = true
+        Me.Relations.Add(Me.relationLog_Invitation)
+        Me.relationLog_InvitationResponse = New Global.System.Data.DataRelation("Log_InvitationResponse", New Global.System.Data.DataColumn() {Me.tableLog.Log_IdColumn}, New Global.System.Data.DataColumn() {Me.tableInvitationResponse.Log_IdColumn}, false)
+        Me.relationLog_InvitationResponse.Nested = true
+        Me.Relations.Add(Me.relationLog_InvitationResponse)
         Dim fkc As Global.System.Data.ForeignKeyConstraint
         fkc = New Global.System.Data.ForeignKeyConstraint("Log_Message", New Global.System.Data.DataColumn() {Me.tableLog.Log_IdColumn}, New Global.System.Data.DataColumn() {Me.tableMessage.Log_IdColumn})
         Me.tableMessage.Constraints.Add(fkc)
@@ -467,42 +505,6 @@ Partial Public Class NewDataSet
         fkc.AcceptRejectRule = Global.System.Data.AcceptRejectRule.None
         fkc.DeleteRule = Global.System.Data.Rule.Cascade
         fkc.UpdateRule = Global.System.Data.Rule.Cascade
-        Me.relationLog_Message = New Global.System.Data.DataRelation("Log_Message", New Global.System.Data.DataColumn() {Me.tableLog.Log_IdColumn}, New Global.System.Data.DataColumn() {Me.tableMessage.Log_IdColumn}, false)
-        Me.relationLog_Message.Nested = true
-        Me.Relations.Add(Me.relationLog_Message)
-        Me.relationMessage_From = New Global.System.Data.DataRelation("Message_From", New Global.System.Data.DataColumn() {Me.tableMessage.Message_IdColumn}, New Global.System.Data.DataColumn() {Me.tableFrom.Message_IdColumn}, false)
-        Me.relationMessage_From.Nested = true
-        Me.Relations.Add(Me.relationMessage_From)
-        Me.relationInvitation_From = New Global.System.Data.DataRelation("Invitation_From", New Global.System.Data.DataColumn() {Me.tableInvitation.Invitation_IdColumn}, New Global.System.Data.DataColumn() {Me.tableFrom.Invitation_IdColumn}, false)
-        Me.relationInvitation_From.Nested = true
-        Me.Relations.Add(Me.relationInvitation_From)
-        Me.relationInvitationResponse_From = New Global.System.Data.DataRelation("InvitationResponse_From", New Global.System.Data.DataColumn() {Me.tableInvitationResponse.InvitationResponse_IdColumn}, New Global.System.Data.DataColumn() {Me.tableFrom.InvitationResponse_IdColumn}, false)
-        Me.relationInvitationResponse_From.Nested = true
-        Me.Relations.Add(Me.relationInvitationResponse_From)
-        Me.relationFrom_User = New Global.System.Data.DataRelation("From_User", New Global.System.Data.DataColumn() {Me.tableFrom.From_IdColumn}, New Global.System.Data.DataColumn() {Me.tableUser.From_IdColumn}, false)
-        Me.relationFrom_User.Nested = true
-        Me.Relations.Add(Me.relationFrom_User)
-        Me.relationTo_User = New Global.System.Data.DataRelation("To_User", New Global.System.Data.DataColumn() {Me.table_To.To_IdColumn}, New Global.System.Data.DataColumn() {Me.tableUser.To_IdColumn}, false)
-        Me.relationTo_User.Nested = true
-        Me.Relations.Add(Me.relationTo_User)
-        Me.relationMessage_To = New Global.System.Data.DataRelation("Message_To", New Global.System.Data.DataColumn() {Me.tableMessage.Message_IdColumn}, New Global.System.Data.DataColumn() {Me.table_To.Message_IdColumn}, false)
-        Me.relationMessage_To.Nested = true
-        Me.Relations.Add(Me.relationMessage_To)
-        Me.relationMessage_Text = New Global.System.Data.DataRelation("Message_Text", New Global.System.Data.DataColumn() {Me.tableMessage.Message_IdColumn}, New Global.System.Data.DataColumn() {Me.tableText.Message_IdColumn}, false)
-        Me.relationMessage_Text.Nested = true
-        Me.Relations.Add(Me.relationMessage_Text)
-        Me.relationInvitation_Text = New Global.System.Data.DataRelation("Invitation_Text", New Global.System.Data.DataColumn() {Me.tableInvitation.Invitation_IdColumn}, New Global.System.Data.DataColumn() {Me.tableText.Invitation_IdColumn}, false)
-        Me.relationInvitation_Text.Nested = true
-        Me.Relations.Add(Me.relationInvitation_Text)
-        Me.relationInvitationResponse_Text = New Global.System.Data.DataRelation("InvitationResponse_Text", New Global.System.Data.DataColumn() {Me.tableInvitationResponse.InvitationResponse_IdColumn}, New Global.System.Data.DataColumn() {Me.tableText.InvitationResponse_IdColumn}, false)
-        Me.relationInvitationResponse_Text.Nested = true
-        Me.Relations.Add(Me.relationInvitationResponse_Text)
-        Me.relationLog_Invitation = New Global.System.Data.DataRelation("Log_Invitation", New Global.System.Data.DataColumn() {Me.tableLog.Log_IdColumn}, New Global.System.Data.DataColumn() {Me.tableInvitation.Log_IdColumn}, false)
-        Me.relationLog_Invitation.Nested = true
-        Me.Relations.Add(Me.relationLog_Invitation)
-        Me.relationLog_InvitationResponse = New Global.System.Data.DataRelation("Log_InvitationResponse", New Global.System.Data.DataColumn() {Me.tableLog.Log_IdColumn}, New Global.System.Data.DataColumn() {Me.tableInvitationResponse.Log_IdColumn}, false)
-        Me.relationLog_InvitationResponse.Nested = true
-        Me.Relations.Add(Me.relationLog_InvitationResponse)
     End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
