@@ -42,6 +42,12 @@ Friend Module Logs
         target.GetType().GetMethod(method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public, Nothing, New Type() {e.GetType()}, Nothing).Invoke(target, New Object() {e})
     End Sub
 
+    Friend Sub CloseWindows()
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Close()
+        Next
+    End Sub
+
     Friend Function OpenHistory(ByVal path As String) As frmHistory
         Dim history As New frmHistory()
         history.Fajl = path

@@ -21,9 +21,7 @@ Public Class MainWindowTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            f.Close()
-        Next
+        Logs.CloseWindows()
         Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree(Logs.AccountsKey, False)
     End Sub
 

@@ -9,9 +9,7 @@ Public Class WindowControlTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            f.Close()
-        Next
+        Logs.CloseWindows()
     End Sub
 
     Private Shared Sub Click(ByVal window As Form, ByVal picture As String)
