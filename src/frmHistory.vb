@@ -58,12 +58,16 @@ Public Class frmHistory
                                           XMLPorukaTXT.Item(br).InnerText}
 
             Catch ex As Exception
-
+                ' A message whose fields can't be read gets a row of empty fields.
+                porukaddd = New Object() {"", "", "", "", ""}
             End Try
 
             ' A row is added for every Message element, even when reading its fields fails, so
             ' grid row br stays aligned with element br for the shading below.
             DataGridView1.Rows.Add(porukaddd)
+            ' The row keeps its message's markup, so Delete Selected finds this message and not
+            ' another one with the same date and time.
+            DataGridView1.Rows(br).Tag = XMLMessageTime.Item(br).OuterXml
 
             Dim session As Integer
             Try
@@ -166,12 +170,15 @@ Public Class frmHistory
         ' Walks backwards so RemoveAt does not shift the rows still to be visited.
         For br = DataGridView1.RowCount - 1 To 0 Step -1
             Try
-                ' A message is found by its Date and Time alone; the first Message under the root
-                ' Log element with both values is removed.
+                ' Of the Messages under the root Log element with the row's Date and Time, the one
+                ' whose markup is the row's is removed.
                 If DataGridView1.Item("CheckColumn", br).Value = True Then
                     ' Find message in XML file and remove it
 
-                    Dim porukaid As XmlNode = XMLFile.SelectSingleNode(CStr("Log/Message[@Date='" + DataGridView1.Item("DateColumn", br).Value + "' and @Time='" + DataGridView1.Item("TimeColumn", br).Value + "']"))
+                    Dim porukaid As XmlNode = Nothing
+                    For Each poruka As XmlNode In XMLFile.SelectNodes(CStr("Log/Message[@Date='" + DataGridView1.Item("DateColumn", br).Value + "' and @Time='" + DataGridView1.Item("TimeColumn", br).Value + "']"))
+                        If poruka.OuterXml = DataGridView1.Rows(br).Tag Then porukaid = poruka
+                    Next
 
                     If porukaid IsNot Nothing Then
                         porukaid.ParentNode.RemoveChild(porukaid)
@@ -201,7 +208,7 @@ Public Class frmHistory
                 ' An unchecked date picker skips the date test. The text test is a case-sensitive
                 ' substring match, so an empty box matches every row. A row whose test throws
                 ' keeps its previous visibility.
-                If (((Not (dtpDate.Checked)) Or (dtpDate.Checked And CDate(DataGridView1.Item("DateColumn", p).Value) = CDate(dtpDate.Value.Date.ToShortDateString))) And (DataGridView1.Item("MessageColumn", p).Value.ToString.Contains(txtMessage.Text))) Then
+                If (((Not (dtpDate.Checked)) OrElse (dtpDate.Checked And CDate(DataGridView1.Item("DateColumn", p).Value) = CDate(dtpDate.Value.Date.ToShortDateString))) And (DataGridView1.Item("MessageColumn", p).Value.ToString.Contains(txtMessage.Text))) Then
 
                     DataGridView1.Rows(p).Visible = True
                 Else

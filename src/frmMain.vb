@@ -37,10 +37,12 @@ Public Class frmMain
                         ReDim Preserve accountsPath(ukupnoAccounts)
                         Me.accountsPath(Me.accountsPath.Length - 2) = CStr(sKey.GetValue("MessageLogPath"))
                     Catch ex As Exception
+                    Finally
+                        If sKey IsNot Nothing Then sKey.Close()
                     End Try
                 End If
             Next
-
+            msnKey.Close()
 
             Try
                 ' This throws when no account was added. Otherwise it raises SelectedIndexChanged,
@@ -124,53 +126,59 @@ Public Class frmMain
                     Dim reader As XmlTextReader = New XmlTextReader(ttfi.FullName)
                     ' With no resolver, external DTDs and entities are not fetched.
                     reader.XmlResolver = Nothing
-                    ' The loop stops once both FriendlyName values are found, so the rest of the
-                    ' file is not read.
-                    Do While (reader.Read() And (exit_from And exit_to) = False)
-                        Select Case reader.NodeType
-                            Case XmlNodeType.Element
+                    Try
+                        ' The loop stops once both FriendlyName values are found, so the rest of the
+                        ' file is not read.
+                        Do While (reader.Read() And (exit_from And exit_to) = False)
+                            Select Case reader.NodeType
+                                Case XmlNodeType.Element
 
-                                If reader.Name = "From" Then
+                                    If reader.Name = "From" Then
 
-                                    ' This steps past the From element, and the attributes are
-                                    ' read from the node that follows it.
-                                    reader.Read()
+                                        ' This steps past the From element, and the attributes are
+                                        ' read from the node that follows it.
+                                        reader.Read()
 
 
-                                    If reader.HasAttributes Then
-                                        Do While (reader.MoveToNextAttribute())
-                                            If reader.Name = "FriendlyName" Then
-                                                exit_from = True
-                                                From = reader.Value
-                                            End If
-                                        Loop
+                                        If reader.HasAttributes Then
+                                            Do While (reader.MoveToNextAttribute())
+                                                If reader.Name = "FriendlyName" Then
+                                                    exit_from = True
+                                                    From = reader.Value
+                                                End If
+                                            Loop
+                                        End If
+                                    ElseIf reader.Name = "To" Then
+
+                                        reader.Read()
+
+
+                                        If reader.HasAttributes Then
+                                            Do While (reader.MoveToNextAttribute())
+                                                If reader.Name = "FriendlyName" Then
+                                                    exit_to = True
+                                                    To_ = reader.Value
+                                                End If
+                                            Loop
+                                        End If
+
                                     End If
-                                ElseIf reader.Name = "To" Then
+                            End Select
 
-                                    reader.Read()
+                            ' A file adds at most one row, because the loop exits right after this.
+                            If (exit_from And exit_to) Then
+                                ' The order matches the grid columns Contact, UserID and Putanja.
+                                podaci = New String() {From, To_, ttfi.FullName}
+                                dgvUsers.Rows.Add(podaci)
 
+                            End If
 
-                                    If reader.HasAttributes Then
-                                        Do While (reader.MoveToNextAttribute())
-                                            If reader.Name = "FriendlyName" Then
-                                                exit_to = True
-                                                To_ = reader.Value
-                                            End If
-                                        Loop
-                                    End If
-
-                                End If
-                        End Select
-
-                        ' A file adds at most one row, because the loop exits right after this.
-                        If (exit_from And exit_to) Then
-                            ' The order matches the grid columns Contact, UserID and Putanja.
-                            podaci = New String() {From, To_, ttfi.FullName}
-                            dgvUsers.Rows.Add(podaci)
-
-                        End If
-
-                    Loop
+                        Loop
+                    Catch ex As Exception
+                        ' A log that can't be read is left out, and the others are still listed.
+                    Finally
+                        reader.Close()
+                    End Try
 
 
                 End If
@@ -178,7 +186,8 @@ Public Class frmMain
 
 
         Catch ex As Exception
-
+            ' The account's log folder can't be read.
+            MsgBox(ex.Message)
         End Try
         
     End Sub

@@ -18,7 +18,7 @@ Public Class HistoryTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        history.Close()
+        Logs.CloseWindows()
     End Sub
 
     Private Function Shown() As String()
@@ -68,18 +68,7 @@ Public Class HistoryTests
     <Fact>
     Public Sub DeleteSelectedRemovesCheckedMessagesFromFileAndGrid()
         history.DataGridView1.Item("CheckColumn", 1).Value = True
-        Dim said As String = Nothing
-        Dim timer As New System.Windows.Forms.Timer() With {.Interval = 200}
-        AddHandler timer.Tick, Sub()
-                                   ' Dismisses the program's message box, keeping what it said.
-                                   For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList()
-                                       timer.Stop()
-                                       said = String.Join("|", box.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Where(Function(f) f.FieldType Is GetType(String)).Select(Function(f) CStr(f.GetValue(box))))
-                                       box.Close()
-                                   Next
-                               End Sub
-        timer.Start()
-        history.btnDelete.PerformClick()
+        Dim said As String = Logs.Answer(Sub() history.btnDelete.PerformClick())
 
         Assert.Contains("Selected messages have been deleted!", said)
         Assert.Equal(New String() {"10:15:00", "10:17:00"}, Shown())
@@ -89,6 +78,33 @@ Public Class HistoryTests
         Assert.Contains("Sure", saved)
         ' Still written as the client writes it, so the main window can read its names.
         Assert.Contains("</Message><Message", saved)
+    End Sub
+
+    <Fact>
+    Public Sub DeleteRemovesTheCheckedOneOfTwoMessagesWithTheSameDateAndTime()
+        Dim twice As String = Logs.Write(Logs.NewFolder(), "Dave.xml",
+                                         Logs.Message("12/15/2026", "10:16:00", 1, "Dave", "Alice", "First"),
+                                         Logs.Message("12/15/2026", "10:16:00", 1, "Dave", "Alice", "Second"))
+        Dim other As frmHistory = Logs.OpenHistory(twice)
+        other.DataGridView1.Item("CheckColumn", 1).Value = True
+        Logs.Answer(Sub() other.btnDelete.PerformClick())
+
+        Dim saved As String = File.ReadAllText(twice)
+        Assert.Contains("First", saved)
+        Assert.DoesNotContain("Second", saved)
+    End Sub
+
+    <Fact>
+    Public Sub LoadShowsAMessageThatCantBeReadAsARowOfEmptyFields()
+        ' The first message has no Time, the third a From with no User.
+        Dim other As frmHistory = Logs.OpenHistory(Logs.Write(Logs.NewFolder(), "Dave.xml",
+                                                              Logs.Message("12/15/2026", "10:16:00", 1, "Dave", "Alice", "First").Replace(" Time=""10:16:00""", ""),
+                                                              Logs.Message("12/15/2026", "10:17:00", 2, "Dave", "Alice", "Second"),
+                                                              Logs.Message("12/15/2026", "10:18:00", 1, "Dave", "Alice", "Third").Replace("<User FriendlyName=""Dave""/>", "")))
+        Dim grid As DataGridView = other.DataGridView1
+        Assert.Equal(3, grid.RowCount)
+        Assert.All(New Integer() {0, 2}, Sub(r) Assert.All(Enumerable.Range(0, 5), Sub(c) Assert.Equal("", grid.Item(c, r).Value)))
+        Assert.Equal("Second", grid.Item("MessageColumn", 1).Value)
     End Sub
 
 End Class

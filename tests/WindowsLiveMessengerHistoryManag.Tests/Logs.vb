@@ -48,6 +48,24 @@ Friend Module Logs
         Next
     End Sub
 
+    ' Runs a step that may show the program's message box, dismisses the box and returns what it
+    ' said (Nothing when no box was shown).
+    Friend Function Answer(ByVal steps As Action) As String
+        Dim said As String = Nothing
+        Dim timer As New System.Windows.Forms.Timer() With {.Interval = 200}
+        AddHandler timer.Tick, Sub()
+                                   For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal).ToList()
+                                       timer.Stop()
+                                       said = String.Join("|", box.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Where(Function(f) f.FieldType Is GetType(String)).Select(Function(f) CStr(f.GetValue(box))))
+                                       box.Close()
+                                   Next
+                               End Sub
+        timer.Start()
+        steps()
+        timer.Stop()
+        Return said
+    End Function
+
     Friend Function OpenHistory(ByVal path As String) As frmHistory
         Dim history As New frmHistory()
         history.Fajl = path

@@ -66,4 +66,22 @@ Public Class MainWindowTests
         Assert.Equal("Yo", history.DataGridView1.Item("MessageColumn", 0).Value)
     End Sub
 
+    <Fact>
+    Public Sub LogThatCantBeReadIsLeftOutAndAMissingFolderIsReported()
+        Dim broken As String = Path.Combine(aliceLogs, "Broken.xml")
+        File.WriteAllText(broken, "<?xml version=""1.0""?><Log><Message")
+        main.cmbAccounts.SelectedIndex = main.cmbAccounts.Items.IndexOf("bob")
+        main.cmbAccounts.SelectedIndex = main.cmbAccounts.Items.IndexOf("alice")
+        Assert.Equal(New String() {Path.Combine(aliceLogs, "Carol.xml"), Path.Combine(aliceLogs, "Dave.xml")}, ListedLogs())
+        ' Every log read, listed or not, is closed again.
+        For Each log As String In New String() {broken, Path.Combine(aliceLogs, "Carol.xml"), Path.Combine(aliceLogs, "Dave.xml")}
+            File.Open(log, FileMode.Open, FileAccess.ReadWrite, FileShare.None).Close()
+        Next
+
+        Directory.Delete(bobLogs, True)
+        Dim said As String = Logs.Answer(Sub() main.cmbAccounts.SelectedIndex = main.cmbAccounts.Items.IndexOf("bob"))
+        Assert.Contains(bobLogs, said)
+        Assert.Empty(ListedLogs())
+    End Sub
+
 End Class

@@ -2,6 +2,7 @@ Public Class StartTests
 
     <Fact>
     Public Sub ProgramStartOpensBorderlessMainWindow()
+        Logs.RecordAccounts()
         Dim opened As frmMain = Nothing
         Dim timer As New Timer() With {.Interval = 200}
         AddHandler timer.Tick, Sub()

@@ -5,6 +5,7 @@ Public Class WindowControlTests
     Private ReadOnly history As frmHistory = Logs.OpenHistory(Logs.Write(Logs.NewFolder(), "Carol.xml", Logs.Message("12/14/2026", "10:15:00", 1, "Alice", "Carol", "Hello")))
 
     Public Sub New()
+        Logs.RecordAccounts()
         main.Show()
     End Sub
 
