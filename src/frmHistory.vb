@@ -32,8 +32,8 @@ Public Class frmHistory
         XMLLogTime = XMLFile.GetElementsByTagName("Log")
         ' Message tag list
         Dim XMLMessageTime As XmlNodeList
-        ' The Message, From, To and Text lists are read in parallel by index, so the nth From, To
-        ' and Text are taken to belong to the nth Message.
+        ' A row takes the From, To and Text inside its own Message, since an Invitation holds a
+        ' From and a Text too.
         XMLMessageTime = XMLFile.GetElementsByTagName("Message")
         ' From, To tag list
         Dim XMLPorukaFrom As XmlNodeList
@@ -53,9 +53,9 @@ Public Class frmHistory
             Try
                 porukaddd = New Object() {XMLMessageTime.Item(br).Attributes("Date").InnerText, _
                                           XMLMessageTime.Item(br).Attributes("Time").InnerText, _
-                                          XMLPorukaFrom.Item(br).ChildNodes(0).Attributes("FriendlyName").InnerText, _
-                                          XMLPorukaTo.Item(br).ChildNodes(0).Attributes("FriendlyName").InnerText, _
-                                          XMLPorukaTXT.Item(br).InnerText}
+                                          XMLMessageTime.Item(br)("From").ChildNodes(0).Attributes("FriendlyName").InnerText, _
+                                          XMLMessageTime.Item(br)("To").ChildNodes(0).Attributes("FriendlyName").InnerText, _
+                                          XMLMessageTime.Item(br)("Text").InnerText}
 
             Catch ex As Exception
                 ' A message whose fields can't be read gets a row of empty fields.

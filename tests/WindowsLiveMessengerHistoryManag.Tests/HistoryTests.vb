@@ -95,16 +95,17 @@ Public Class HistoryTests
     End Sub
 
     <Fact>
-    Public Sub LoadShowsAMessageThatCantBeReadAsARowOfEmptyFields()
-        ' The first message has no Time, the third a From with no User.
+    Public Sub LoadReadsEachRowFromItsOwnMessageAndShowsOneThatCantBeReadAsEmptyFields()
+        ' The first message has no Time, the third a From with no User; an invitation comes between.
         Dim other As frmHistory = Logs.OpenHistory(Logs.Write(Logs.NewFolder(), "Dave.xml",
                                                               Logs.Message("12/15/2026", "10:16:00", 1, "Dave", "Alice", "First").Replace(" Time=""10:16:00""", ""),
+                                                              "<Invitation Date=""12/15/2026"" Time=""10:16:30"" SessionID=""2""><From><User FriendlyName=""Erin""/></From><File>a.jpg</File><Text>Erin sends a.jpg</Text></Invitation>",
                                                               Logs.Message("12/15/2026", "10:17:00", 2, "Dave", "Alice", "Second"),
                                                               Logs.Message("12/15/2026", "10:18:00", 1, "Dave", "Alice", "Third").Replace("<User FriendlyName=""Dave""/>", "")))
         Dim grid As DataGridView = other.DataGridView1
         Assert.Equal(3, grid.RowCount)
         Assert.All(New Integer() {0, 2}, Sub(r) Assert.All(Enumerable.Range(0, 5), Sub(c) Assert.Equal("", grid.Item(c, r).Value)))
-        Assert.Equal("Second", grid.Item("MessageColumn", 1).Value)
+        Assert.Equal(New Object() {"12/15/2026", "10:17:00", "Dave", "Alice", "Second"}, Enumerable.Range(0, 5).Select(Function(c) grid.Item(c, 1).Value).ToArray())
     End Sub
 
 End Class
