@@ -35,14 +35,6 @@ Public Class frmHistory
         ' A row takes the From, To and Text inside its own Message, since an Invitation holds a
         ' From and a Text too.
         XMLMessageTime = XMLFile.GetElementsByTagName("Message")
-        ' From, To tag list
-        Dim XMLPorukaFrom As XmlNodeList
-        XMLPorukaFrom = XMLFile.GetElementsByTagName("From")
-        Dim XMLPorukaTo As XmlNodeList
-        XMLPorukaTo = XMLFile.GetElementsByTagName("To")
-        ' Text tag list
-        Dim XMLPorukaTXT As XmlNodeList
-        XMLPorukaTXT = XMLFile.GetElementsByTagName("Text")
 
         Dim br As Integer = 0
         ' Find all messages and add them to table
