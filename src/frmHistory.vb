@@ -28,45 +28,43 @@ Public Class frmHistory
 
         XMLFile.Load(Fajl) ' Load message history file
 
-        Dim XMLLogTime As XmlNodeList
-        XMLLogTime = XMLFile.GetElementsByTagName("Log")
         ' Message tag list
-        Dim XMLMessageTime As XmlNodeList
+        Dim XMLMessages As XmlNodeList
         ' A row takes the From, To and Text inside its own Message, since an Invitation holds a
         ' From and a Text too.
-        XMLMessageTime = XMLFile.GetElementsByTagName("Message")
+        XMLMessages = XMLFile.GetElementsByTagName("Message")
 
         Dim br As Integer = 0
         ' Find all messages and add them to table
-        Dim porukaddd() As Object
-        porukaddd = Nothing
-        While br < XMLMessageTime.Count
+        Dim rowValues() As Object
+        rowValues = Nothing
+        While br < XMLMessages.Count
 
             Try
-                porukaddd = New Object() {XMLMessageTime.Item(br).Attributes("Date").InnerText, _
-                                          XMLMessageTime.Item(br).Attributes("Time").InnerText, _
-                                          XMLMessageTime.Item(br)("From").ChildNodes(0).Attributes("FriendlyName").InnerText, _
-                                          XMLMessageTime.Item(br)("To").ChildNodes(0).Attributes("FriendlyName").InnerText, _
-                                          XMLMessageTime.Item(br)("Text").InnerText}
+                rowValues = New Object() {XMLMessages.Item(br).Attributes("Date").InnerText, _
+                                          XMLMessages.Item(br).Attributes("Time").InnerText, _
+                                          XMLMessages.Item(br)("From").ChildNodes(0).Attributes("FriendlyName").InnerText, _
+                                          XMLMessages.Item(br)("To").ChildNodes(0).Attributes("FriendlyName").InnerText, _
+                                          XMLMessages.Item(br)("Text").InnerText}
 
             Catch ex As Exception
                 ' A message whose fields can't be read gets a row of empty fields.
-                porukaddd = New Object() {"", "", "", "", ""}
+                rowValues = New Object() {"", "", "", "", ""}
             End Try
 
             ' A row is added for every Message element, even when reading its fields fails, so
             ' grid row br stays aligned with element br for the shading below.
-            DataGridView1.Rows.Add(porukaddd)
+            DataGridView1.Rows.Add(rowValues)
             ' The row keeps its message's markup, so Delete Selected finds this message and not
             ' another one with the same date and time.
-            DataGridView1.Rows(br).Tag = XMLMessageTime.Item(br).OuterXml
+            DataGridView1.Rows(br).Tag = XMLMessages.Item(br).OuterXml
 
             Dim session As Integer
             Try
                 ' Quotes are stripped before conversion. A SessionID of "3" gives 3, which is odd
                 ' and shades the row, while 4 stays white. A missing or non-numeric ID leaves the
                 ' row unshaded.
-                session = CInt(Replace(XMLMessageTime.Item(br).Attributes("SessionID").InnerText, """", ""))
+                session = CInt(Replace(XMLMessages.Item(br).Attributes("SessionID").InnerText, """", ""))
                 If ((session And 1) = 1) Then
                     ' The row gets its own copy of the style it shares with the row template, so the
                     ' other rows stay white.
