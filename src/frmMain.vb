@@ -12,7 +12,7 @@ Public Class frmMain
         AddHandler agpHeader.MouseDown, AddressOf agpHeader_MouseDown
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim sKey As Microsoft.Win32.RegistryKey = Nothing
         Dim kljuceviniz() As String = Nothing
         Dim msnKey As Microsoft.Win32.RegistryKey = Nothing
@@ -196,7 +196,7 @@ Public Class frmMain
         Me.Close()
     End Sub
 
-    Private Sub AboutToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
+    Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
         Dim who As New AboutBox
         who.Show()
     End Sub
