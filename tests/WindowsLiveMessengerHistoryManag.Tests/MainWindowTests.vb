@@ -22,7 +22,7 @@ Public Class MainWindowTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Logs.CloseWindows()
-        Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree(Logs.AccountsKey, False)
+        Logs.RecordAccounts()
     End Sub
 
     Private Function ListedLogs() As String()
